@@ -1,0 +1,15 @@
+Public Class tabpagecontrol
+
+    Private tab As TabControl
+
+
+    ''' <summary>
+    ''' Exposes the held TabControl typed as Object, so callers must cast it.
+    ''' </summary>
+    Public ReadOnly Property cytetro() As Object
+        Get
+            Return Me.tab
+        End Get
+    End Property
+
+End Class
