@@ -36,5 +36,55 @@ Partial Public Class Form1
 
 #End Region
 
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        hookbrowser(WebBrowser1)
+        Try
+            refreshfav()
+        Catch ex As ArgumentException
+            ' Mono on Linux has no Favorites folder (an empty path); the menu keeps its fixed
+            ' items.
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Opens a blank tab, selects it and returns its browser, which WebBrowser1 then points at.
+    ''' </summary>
+    Private Function newpage() As WebBrowser
+        Dim page As New TabPage
+        TabControl1.TabPages.Add(page)
+        createwebbrowser(page)
+        TabControl1.SelectedTab = page
+        Return WebBrowser1
+    End Function
+
+    ''' <summary>
+    ''' Puts a new browser showing about:blank into the page, by default the current tab after its
+    ''' browser was disposed, and points WebBrowser1 at it.
+    ''' </summary>
+    Private Sub createwebbrowser(Optional ByVal page As TabPage = Nothing)
+        If page Is Nothing Then page = TabControl1.SelectedTab
+        Dim browser As New WebBrowser
+        browser.Dock = DockStyle.Fill
+        page.Controls.Add(browser)
+        WebBrowser1 = browser
+        browser.Navigate("about:blank")
+        hookbrowser(browser)
+    End Sub
+
+    ''' <summary>
+    ''' Joins IE's pop-up and status events of the browser's ActiveX control to newwindow2 and
+    ''' statuestextchange.
+    ''' </summary>
+    Private Sub hookbrowser(ByVal browser As WebBrowser)
+        Try
+            Dim ie As SHDocVw.WebBrowser = browser.ActiveXInstance
+            AddHandler ie.NewWindow2, AddressOf newwindow2
+            AddHandler ie.StatusTextChange, AddressOf statuestextchange
+        Catch ex As NotSupportedException
+            ' Mono's WebBrowser has no ActiveX control behind it and always throws here; the tab
+            ' then works without those two events.
+        End Try
+    End Sub
+
 
 End Class

@@ -1,4 +1,3 @@
-Imports SHDocVw
 Imports Microsoft.Win32
 Imports System.IO
 
