@@ -148,9 +148,9 @@ Partial Public Class Form1
             ' Every icon is added under the same key, so it is looked up by position. The new
             ' image is appended, which makes Count - 1 its index.
             ImageList1.Images.Add(key, Image.FromFile(filename))
-            TabControl1.TabPages(WebBrowser1.Parent.TabIndex).ImageIndex = ImageList1.Images.Count - 1
+            TabControl1.TabPages(TabControl1.TabPages.IndexOf(WebBrowser1.Parent)).ImageIndex = ImageList1.Images.Count - 1
         Else
-            TabControl1.TabPages(WebBrowser1.Parent.TabIndex).ImageIndex = 0
+            TabControl1.TabPages(TabControl1.TabPages.IndexOf(WebBrowser1.Parent)).ImageIndex = 0
         End If
     End Sub
     Private Sub webbrowser1_unload(ByVal sender As Object, ByVal e As System.Windows.Forms.HtmlElementEventArgs)
@@ -317,6 +317,9 @@ Partial Public Class Form1
             Dim browser As WebBrowser = TabControl1.SelectedTab.Controls(0)
             browser.Dispose()
             TabControl1.TabPages.Remove(b)
+            ' Mono raises no SelectedIndexChanged when the tab taking the closed one's place keeps
+            ' its index, so the shown tab is followed here.
+            TabControl1_SelectedIndexChanged(TabControl1, EventArgs.Empty)
         Else
             WebBrowser1 = defbrowser()
             WebBrowser1.Navigate("about:blank")

@@ -505,7 +505,8 @@ Partial Public Class Form1
     Private Sub 关闭ToolStripMenuItem_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 关闭ToolStripMenuItem.MouseDown
         For i As Integer = 0 To TabControl1.TabPages.Count - 1
             Dim r As Rectangle = TabControl1.GetTabRect(i)
-            If r.Contains(e.X, e.Y) Then
+            ' e is relative to the menu item; the menu opened where the tab strip was clicked.
+            If r.Contains(TabControl1.PointToClient(CtMStab.Bounds.Location)) Then
                 Dim tp As TabPage = TabControl1.TabPages(i)
                 TabControl1.SelectedTab = tp
                 closetab(tp)
