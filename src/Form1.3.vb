@@ -273,11 +273,11 @@ Partial Public Class Form1
         AboutBox.ShowDialog()
     End Sub
 
-    Private Sub Internet设置ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Internet设置ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Internet设置ToolStripMenuItem.Click
         Shell("rundll32.exe   shell32.dll,Control_RunDLL   inetcpl.cpl,,0", AppWinStyle.NormalFocus)
     End Sub
 
-    Private Sub 删除浏览器记录ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 删除浏览器记录ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 删除浏览器记录ToolStripMenuItem.Click
         Dim shelstring As String = "rundll32"
         ' The DLL path is quoted so a working directory containing spaces still forms one
         ' argument.
@@ -327,19 +327,19 @@ Partial Public Class Form1
     End Sub
     '********************************************************************************************
     '    google工具栏
-    Private Sub GoogleDocToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GoogleDocToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoogleDocToolStripMenuItem.Click
         brows("http://doc.google.com")
     End Sub
 
-    Private Sub GoogleNoteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GoogleNoteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoogleNoteToolStripMenuItem.Click
         brows("http://www.google.com/notebook/?hl=zh-CN")
     End Sub
 
-    Private Sub GoogleCalendarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GoogleCalendarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoogleCalendarToolStripMenuItem.Click
         brows("http://www.google.com/calendar/render")
     End Sub
 
-    Private Sub GmailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GmailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GmailToolStripMenuItem.Click
         brows("http://mail.google.com")
     End Sub
     '——————————————————————————————————————————————————————————
@@ -358,22 +358,22 @@ Partial Public Class Form1
     '郵箱     End
     '————————————————————————————————————————————————————————––
     '聽音樂看頻道  Begin
-    Private Sub 百度mp3ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 百度mp3ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 百度mp3ToolStripMenuItem.Click
         brows("http://mp3.baidu.com")
     End Sub
 
 
-    Private Sub PpstreamToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PpstreamToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PpstreamToolStripMenuItem.Click
         brows("http://www.ppstream.com/tv_online.php")
     End Sub
 
-    Private Sub PpliveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PpliveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PpliveToolStripMenuItem.Click
         brows("http://www.pplive.com/zh-cn/play.html")
     End Sub
-    Private Sub ＱＱToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ＱＱToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ＱＱToolStripMenuItem.Click
         brows("http://qqgame.qq.com/")
     End Sub
-    Private Sub PicasaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PicasaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicasaToolStripMenuItem.Click
         brows("http://picasa.google.com/intl/zh-CN/")
     End Sub
     '聽音樂看頻道  end
@@ -422,11 +422,11 @@ Partial Public Class Form1
         brows("http://office.microsoft.com/search/redir.aspx?assetid=ES790020332052&CTT=96&Origin=CL100570422052")
     End Sub
     '在線網盤
-    Private Sub GbaopanToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        brows("http://www,gbaopan.com")
+    Private Sub GbaopanToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GbaopanToolStripMenuItem.Click
+        brows("http://www.gbaopan.com")
     End Sub
 
-    Private Sub 永硕ＥToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 永硕ＥToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 永硕ＥToolStripMenuItem.Click
         brows("http://www.ys168.com")
     End Sub
 

@@ -33,34 +33,34 @@ Partial Public Class Form1
 #End Region
 
 #Region "新闻"
-    Private Sub 百度新闻ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 百度新闻ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 百度新闻ToolStripMenuItem.Click
         brows("http://news.baidu.com")
     End Sub
 
-    Private Sub Google新闻ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Google新闻ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Google新闻ToolStripMenuItem.Click
         brows("http://news.google.com/")
 
     End Sub
 
-    Private Sub 新浪新闻ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 新浪新闻ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新浪新闻ToolStripMenuItem.Click
         brows("http://news.sina.com.cn/")
     End Sub
-    Private Sub 新华新闻ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 新华新闻ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新华新闻ToolStripMenuItem.Click
         brows("http://www.xinhuanet.com/")
     End Sub
 #End Region
 
-    Private Sub 新浪ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 新浪ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新浪ToolStripMenuItem.Click
         brows("http://blog.sina.com")
     End Sub
-    Private Sub BlogspotToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BlogspotToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BlogspotToolStripMenuItem.Click
         brows("https://www.blogger.com/")
     End Sub
-    Private Sub Sohu博客ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Sohu博客ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sohu博客ToolStripMenuItem.Click
         brows("http://blog.sohu.com/")
     End Sub
 
-    Private Sub LivespaceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LivespaceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LivespaceToolStripMenuItem.Click
         brows("http://spaces.live.com/")
     End Sub
 
@@ -211,7 +211,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub 整理收藏夹ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 整理收藏夹ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 整理收藏夹ToolStripMenuItem.Click
         ' The menu is rebuilt after the organize dialog so that renames, moves and deletions show
         ' up.
         orderfav()
@@ -405,7 +405,7 @@ Partial Public Class Form1
     Private Sub addtofav()
         Dim favobj As New SHDocVw.ShellUIHelper()
 
-        If Not WebBrowser1.Url.ToString.Contains(":") Then
+        If WebBrowser1.Url.ToString <> "about:blank" Then
             favobj.AddFavorite(WebBrowser1.Url.ToString, WebBrowser1.Document.Title)
         End If
     End Sub
@@ -415,7 +415,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub 添加到收藏夹ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 添加到收藏夹ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 添加到收藏夹ToolStripMenuItem.Click
 
         ' Rebuilding after adding makes the new favorite appear in the menu.
         addtofav()

@@ -151,7 +151,7 @@ Public Class Engine
     Private Sub Show(ByVal url As String)
         Dim address As Uri = Nothing
         If String.IsNullOrEmpty(url) Then url = "about:blank"
-        If Not Uri.TryCreate(url, UriKind.Absolute, address) Then address = New Uri("http://" & url)
+        If Not Uri.TryCreate(url, UriKind.Absolute, address) AndAlso Not Uri.TryCreate("http://" & url, UriKind.Absolute, address) Then address = New Uri("about:blank")
         url = address.ToString
         RaiseEvent StatusChanged(Me, New StatusChangedEventArgs(url, 0))
         RaiseEvent LoadStarted(Me, New LoadStartedEventArgs(url, Nothing))
