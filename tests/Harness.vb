@@ -33,28 +33,36 @@ Public Class PageServer
     Private Sub Serve()
         Do
             Using client As Net.Sockets.TcpClient = listener.AcceptTcpClient(), stream As Net.Sockets.NetworkStream = client.GetStream()
-                Dim reader As New StreamReader(stream)
-                Dim request As String() = reader.ReadLine().Split(" "c)
-                Do While reader.ReadLine() <> ""
-                Loop
-                If request(0) <> "GET" Then Continue Do
-                SyncLock served
-                    served.Add(request(1))
-                End SyncLock
-                Dim address As New Uri(request(1))
-                Dim status As String = "200 OK", body As Byte() = icon
-                If address.AbsolutePath <> "/favicon.ico" Then
-                    Dim title As String = Uri.UnescapeDataString(address.Segments.Last())
-                    body = Text.Encoding.UTF8.GetBytes(If(title = "/", "<p>", "<title>" & title & "</title>"))
-                ElseIf address.Host.StartsWith("noicon") Then
-                    status = "404 Not Found"
-                    body = New Byte() {}
-                End If
-                Dim head As String = "HTTP/1.1 " & status & vbCrLf & "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf
-                stream.Write(Text.Encoding.ASCII.GetBytes(head), 0, head.Length)
-                stream.Write(body, 0, body.Length)
+                Try
+                    Answer(stream)
+                Catch ex As Exception
+                    ' A connection the browser dropped, or a tunnel for https: no page.
+                End Try
             End Using
         Loop
+    End Sub
+
+    Private Sub Answer(ByVal stream As Net.Sockets.NetworkStream)
+        Dim reader As New StreamReader(stream)
+        Dim request As String() = reader.ReadLine().Split(" "c)
+        Do While reader.ReadLine() <> ""
+        Loop
+        If request(0) <> "GET" Then Return
+        SyncLock served
+            served.Add(request(1))
+        End SyncLock
+        Dim address As New Uri(request(1))
+        Dim status As String = "200 OK", body As Byte() = icon
+        If address.AbsolutePath <> "/favicon.ico" Then
+            Dim title As String = Uri.UnescapeDataString(address.Segments.Last())
+            body = Text.Encoding.UTF8.GetBytes(If(title = "/", "<p>", "<title>" & title & "</title>"))
+        ElseIf address.Host.StartsWith("noicon") Then
+            status = "404 Not Found"
+            body = New Byte() {}
+        End If
+        Dim head As String = "HTTP/1.1 " & status & vbCrLf & "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf
+        stream.Write(Text.Encoding.ASCII.GetBytes(head), 0, head.Length)
+        stream.Write(body, 0, body.Length)
     End Sub
 End Class
 
