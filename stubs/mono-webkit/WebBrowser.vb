@@ -73,6 +73,7 @@ Public Class Engine
     Private place As Integer = -1
     Private page As IDocument
     Private ReadOnly pageWindow As IWindow = EngineProxy.Make(GetType(IWindow), New Window)
+    Private ReadOnly navigator As INavigation = EngineProxy.Make(GetType(INavigation), Me)
 
     Public Event StatusChanged As StatusChangedEventHandler
     Public Event LoadStarted As LoadStartedEventHandler
@@ -86,7 +87,7 @@ Public Class Engine
 
     Public ReadOnly Property Navigation() As INavigation
         Get
-            Return EngineProxy.Make(GetType(INavigation), Me)
+            Return navigator
         End Get
     End Property
 
