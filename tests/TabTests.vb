@@ -6,6 +6,10 @@ Public Class TabTests
         Return New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2)
     End Function
 
+    Private Function TabTexts() As IEnumerable(Of String)
+        Return form.TabControl1.TabPages.Cast(Of TabPage).Select(Function(p) p.Text)
+    End Function
+
     <Test>
     Public Sub NewTabFromMenuDoubleClickAndMiddleClick()
         form.新建标签页ToolStripMenuItem1.PerformClick()
@@ -23,16 +27,16 @@ Public Class TabTests
         Enter("http://site.test/B")
         Enter("http://site.test/C")
         Raise(form.TabControl1, "OnMouseDoubleClick", Click(MouseButtons.Left, Header(0), 2))
-        Assert.AreEqual({"B", "C"}, form.TabControl1.TabPages.Cast(Of TabPage).Select(Function(p) p.Text))
+        Assert.AreEqual({"B", "C"}, TabTexts())
         Assert.AreEqual({"B-NorvaRen alpha版本", "http://site.test/B"}, {form.Text, form.ComboBox1.Text}, "the tab now shown")
         Assert.AreSame(form.TabControl1.SelectedTab.Controls(0), form.WebBrowser1)
         Raise(form.TabControl1, "OnMouseDown", Click(MouseButtons.Middle, Header(1)))
-        Assert.AreEqual({"B"}, form.TabControl1.TabPages.Cast(Of TabPage).Select(Function(p) p.Text))
+        Assert.AreEqual({"B"}, TabTexts())
         Enter("http://site.test/D")
         form.CtMStab.Show(form.TabControl1, Header(1))
         Raise(form.关闭ToolStripMenuItem, "OnMouseDown", Click(MouseButtons.Left, New Drawing.Point(20, 8)))
         form.CtMStab.Close()
-        Assert.AreEqual({"B"}, form.TabControl1.TabPages.Cast(Of TabPage).Select(Function(p) p.Text), "关闭 closes the tab it was opened on")
+        Assert.AreEqual({"B"}, TabTexts(), "关闭 closes the tab it was opened on")
         Raise(form.TabControl1, "OnMouseDoubleClick", Click(MouseButtons.Left, Header(0), 2))
         Assert.AreEqual(1, form.TabControl1.TabCount)
         Assert.AreEqual("about:blank", form.WebBrowser1.Url.ToString)
@@ -62,7 +66,7 @@ Public Class TabTests
         Assert.AreEqual(2, server.Count("http://site.test/S1"))
         form.TabControl1.SelectedIndex = 2
         Enter("http://site.test/S3")
-        Assert.AreEqual({"S1", "S2", "S3"}, form.TabControl1.TabPages.Cast(Of TabPage).Select(Function(p) p.Text))
+        Assert.AreEqual({"S1", "S2", "S3"}, TabTexts())
     End Sub
 
     <Test>
