@@ -134,6 +134,11 @@ Partial Public Class Form1
                 icopath = ""
             Catch ex As ArgumentException
                 icopath = ""
+            Catch ex As UriFormatException
+                ' A page with no host, such as a local file, has no icon address.
+                icopath = ""
+            Finally
+                If res IsNot Nothing Then res.Close()
             End Try
         Else
             icopath = iconfile

@@ -3,7 +3,7 @@
 ''' <summary>
 ''' Serves every page the tests open, whatever its host, as the proxy that http_proxy names: a
 ''' page's title is the last segment of its path (none for a path ending in "/"), and every host
-''' but those named noicon... serves /favicon.ico.
+''' but those named noicon... serves /favicon.ico, those named nolength... without its length.
 ''' </summary>
 Public Class PageServer
     Private ReadOnly listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
@@ -60,7 +60,7 @@ Public Class PageServer
             status = "404 Not Found"
             body = New Byte() {}
         End If
-        Dim head As String = "HTTP/1.1 " & status & vbCrLf & "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf
+        Dim head As String = "HTTP/1.1 " & status & vbCrLf & If(address.Host.StartsWith("nolength"), "", "Content-Length: " & body.Length & vbCrLf) & "Connection: close" & vbCrLf & vbCrLf
         stream.Write(Text.Encoding.ASCII.GetBytes(head), 0, head.Length)
         stream.Write(body, 0, body.Length)
     End Sub

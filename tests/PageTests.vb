@@ -31,13 +31,23 @@ Public Class PageTests
         Assert.AreEqual(title & "-NorvaRen alpha版本", form.Text)
     End Sub
 
-    <Test>
-    Public Sub PageWithoutTitleOrIconShowsTheDefaults()
-        Enter("http://noicon.test/")
+    <TestCase("http://noicon.test/")>
+    <TestCase("file:///tmp/")>
+    Public Sub PageWithoutTitleOrIconShowsTheDefaults(ByVal address As String)
+        Enter(address)
         Assert.AreEqual("NorvaRen alpha版本", form.Text)
         Assert.AreEqual("", form.TabPage1.Text)
         Assert.AreEqual(0, form.TabPage1.ImageIndex)
-        Assert.AreEqual("http://noicon.test/", form.ComboBox1.Text)
+        Assert.AreEqual(address, form.ComboBox1.Text)
+    End Sub
+
+    <Test>
+    Public Sub IconsSentWithoutLengthLeaveLaterPagesLoading()
+        For Each title As String In {"One", "Two", "Three"}
+            Enter("http://nolength.test/" & title)
+            Assert.AreEqual(title, form.TabControl1.SelectedTab.Text)
+            Assert.AreEqual(0, form.TabControl1.SelectedTab.ImageIndex)
+        Next
     End Sub
 
     <Test>
