@@ -294,7 +294,8 @@ Partial Public Class Form1
         ' Maximum is set before Value so the new value is checked against the new range, not the
         ' old one.
         ToolStripProgressBar1.Maximum = e.MaximumProgress
-        ToolStripProgressBar1.Value = e.CurrentProgress
+        ' A download that is done reports -1, which is no value for the bar.
+        If e.CurrentProgress >= 0 Then ToolStripProgressBar1.Value = e.CurrentProgress
     End Sub
 
     ''' <summary>

@@ -81,5 +81,7 @@ Public Class PageTests
         Assert.IsTrue(shown)
         Assert.IsFalse(form.ToolStripProgressBar1.Visible)
         Assert.AreEqual("http://site.test/Busy", form.TSlstatue.Text)
+        ' IE reports -1 once a download is done.
+        Raise(form.WebBrowser1, "OnProgressChanged", New WebBrowserProgressChangedEventArgs(-1, 100))
     End Sub
 End Class
