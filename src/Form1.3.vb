@@ -164,7 +164,7 @@ Partial Public Class Form1
         ' Acts only once the document is gone, meaning the page closed its own window.
         If (WebBrowser1.Document Is Nothing) Then
             tp = WebBrowser1.Parent
-            If TabControl1.TabPages.Count < 1 Then tpc = 0
+            If TabControl1.TabPages.Count > 1 Then tpc = 1
             If tpc <> 0 Then
                 TabControl1.TabPages.Remove(tp)
             Else
