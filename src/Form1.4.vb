@@ -373,20 +373,21 @@ Partial Public Class Form1
             ' An existing cache file is returned as is, and nothing is downloaded again.
             If System.IO.File.Exists(c) = False Then
 
-                Dim request As HttpWebRequest = DirectCast(WebRequest.Create(b), HttpWebRequest)
+                ' A local icon path gives a file request, not an HTTP one.
+                Dim request As WebRequest = WebRequest.Create(b)
 
-                Dim response As HttpWebResponse
+                Dim response As WebResponse
                 Try
 
                     ' Any failure of the request, including HTTP error statuses, makes geticon
                     ' return "", so the caller uses the embedded wj.jpg image.
-                    response = DirectCast(request.GetResponse(), HttpWebResponse)
+                    response = request.GetResponse()
                 Catch
 
                     Return ""
                 End Try
                 Dim stream As IO.Stream = response.GetResponseStream()
-                If stream.GetType.ToString = "image" Then
+                If response.ContentType.StartsWith("image") Then
                     Dim img As Image = Image.FromStream(stream)
                     img.Save(c, System.Drawing.Imaging.ImageFormat.Icon)
                     stream.Close()
@@ -394,6 +395,7 @@ Partial Public Class Form1
 
                 Else : c = ""
                 End If
+                response.Close()
             End If
         Else : c = ""
         End If
