@@ -82,7 +82,7 @@ Partial Public Class Form1
         If e.MouseButtonsPressed = Windows.Forms.MouseButtons.Middle Then
             span1 = Now.Subtract(t)
             If span1 > span2 Then
-                blank2 = WebBrowser1.Document.GetElementFromPoint(e.MousePosition)
+                blank2 = WebBrowser1.Document.GetElementFromPoint(e.ClientMousePosition)
                 ' Only the clicked element and its direct parent are checked for an A tag. A link
                 ' whose text sits two or more elements deep is not opened.
                 If blank2.TagName = "A" Then
