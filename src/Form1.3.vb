@@ -269,8 +269,8 @@ Partial Public Class Form1
             urlTemplate = "http://www.google.com/search?hl=zh-CN&ie=gb2312&q=%S"
         End If
         ' Replace is case-sensitive, so only an upper-case %S is filled. The search text goes into
-        ' the URL as typed, without encoding.
-        searchUrl = Replace(urlTemplate, "%S", ComboBox2.Text)
+        ' the URL encoded in gb2312, the encoding the engines' addresses ask for.
+        searchUrl = Replace(urlTemplate, "%S", Web.HttpUtility.UrlEncode(ComboBox2.Text, System.Text.Encoding.GetEncoding("gb2312")))
         WebBrowser1.Navigate(searchUrl)
     End Sub
 
