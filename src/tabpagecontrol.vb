@@ -6,7 +6,7 @@ Public Class tabpagecontrol
     ''' <summary>
     ''' Exposes the held TabControl typed as Object, so callers must cast it.
     ''' </summary>
-    Public ReadOnly Property cytetro() As Object
+    Public ReadOnly Property tabcontrol() As Object
         Get
             Return Me.tab
         End Get
