@@ -41,9 +41,7 @@ Partial Public Class Form1
 
     Private Sub WebBrowser1_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
         Dim _tabpage As TabPage
-        Dim titleLength As Int32
         _tabpage = WebBrowser1.Parent
-        titleLength = _tabpage.Text.Length
         Me.Text = WebBrowser1.DocumentTitle & "-NorvaRen alpha版本"
         ' Titles of 20 or more characters are cut to 20 plus an ellipsis. A 25-character title
         ' shows its first 20 characters and "…", and a 20-character title shows all 20 and "…".
@@ -65,7 +63,7 @@ Partial Public Class Form1
         ToolStripProgressBar1.Visible = False
         AddHandler WebBrowser1.Document.Window.Unload, AddressOf webbrowser1_unload
         ' Blank pages skip the icon download and get the default icon at index 0.
-        If ComboBox1.Text.ToString <> "about:blank" Then
+        If ComboBox1.Text <> "about:blank" Then
             seticon(geturlicon(WebBrowser1.Url))
         Else
             _tabpage.ImageIndex = 0
@@ -74,7 +72,7 @@ Partial Public Class Form1
 
     Private Sub WebBrowser_mousedown(ByVal sender As Object, ByVal e As System.Windows.Forms.HtmlElementEventArgs)
 
-        Dim span1 As TimeSpan, blank2 As HtmlElement
+        Dim span1 As TimeSpan, element As HtmlElement
         ' New TimeSpan(1) is one tick (100 ns), so a middle-click is ignored only if it comes
         ' within one tick of the last link opened. t is updated only when a link is actually
         ' opened.
@@ -82,14 +80,14 @@ Partial Public Class Form1
         If e.MouseButtonsPressed = Windows.Forms.MouseButtons.Middle Then
             span1 = Now.Subtract(t)
             If span1 > span2 Then
-                blank2 = WebBrowser1.Document.GetElementFromPoint(e.ClientMousePosition)
+                element = WebBrowser1.Document.GetElementFromPoint(e.ClientMousePosition)
                 ' Only the clicked element and its direct parent are checked for an A tag. A link
                 ' whose text sits two or more elements deep is not opened.
-                If blank2.TagName = "A" Then
-                    brows(blank2.GetAttribute("href"))
+                If element.TagName = "A" Then
+                    brows(element.GetAttribute("href"))
                     t = Now
-                ElseIf blank2.Parent.TagName = "A" Then
-                    brows(blank2.Parent.GetAttribute("href"))
+                ElseIf element.Parent.TagName = "A" Then
+                    brows(element.Parent.GetAttribute("href"))
                     t = Now
                 End If
             End If
@@ -208,9 +206,9 @@ Partial Public Class Form1
     ''' through this prompt, since it calls Close.
     ''' </summary>
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim resule As Integer
-        resule = MsgBox("确定退出吗？", MsgBoxStyle.YesNo, "退出")
-        If resule = MsgBoxResult.Yes Then
+        Dim result As Integer
+        result = MsgBox("确定退出吗？", MsgBoxStyle.YesNo, "退出")
+        If result = MsgBoxResult.Yes Then
             End
         Else
             e.Cancel = True
@@ -233,8 +231,8 @@ Partial Public Class Form1
         ppDisp = WebBrowser1.ActiveXInstance.Application
     End Sub
     Private Sub combobox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox2.KeyPress
-        ' Chr(13) is the Enter key, so search runs on Enter, not on each keystroke.
-        If e.KeyChar = Chr(13) Then
+        ' Search runs on Enter, not on each keystroke.
+        If e.KeyChar = ControlChars.Cr Then
             search(ComboBox2.Text)
         End If
     End Sub
@@ -286,7 +284,7 @@ Partial Public Class Form1
         Dim shelstring As String = "rundll32"
         ' The DLL path is quoted so a working directory containing spaces still forms one
         ' argument.
-        shelstring = shelstring & " " & """" & Environment.CurrentDirectory.ToString & "\AssistPurge.dll" & """" & ",RemoveHistoryDialog"
+        shelstring = shelstring & " " & """" & Environment.CurrentDirectory & "\AssistPurge.dll" & """" & ",RemoveHistoryDialog"
         Shell(shelstring, AppWinStyle.MinimizedFocus)
     End Sub
 
@@ -302,9 +300,8 @@ Partial Public Class Form1
     ''' Assumes the first control on the selected tab is its WebBrowser. Any other control there
     ''' makes the conversion fail.
     ''' </summary>
-    Private Function defbrowser()
-        Dim aa As WebBrowser = TabControl1.SelectedTab.Controls(0)
-        Return aa
+    Private Function defbrowser() As WebBrowser
+        Return TabControl1.SelectedTab.Controls(0)
     End Function
 
     Private Sub brows(ByVal a As String)
