@@ -229,7 +229,6 @@ Partial Public Class Form1
     End Sub
     '读取收藏夹到菜单
     Private Sub fav()
-        Dim WinDir As String = System.Environment.SystemDirectory
         Dim mydir As String = Environment.GetFolderPath(Environment.SpecialFolder.Favorites)
         ' Folders are added before shortcut files, so they appear above them in the menu.
         For Each dir As String In Directory.GetDirectories(mydir)
@@ -258,14 +257,14 @@ Partial Public Class Form1
             If fl.Substring(fl.LastIndexOf(".") + 1) = "url" Then
                 Dim mi As New ToolStripMenuItem
                 mi.Text = fl.Substring(fl.LastIndexOf("\") + 1).Replace(".url", "")
-                mi.Tag = fl.ToString
+                mi.Tag = fl
                 menufav.DropDownItems.Add(mi)
-                Dim url As String = geturl(fl.ToString)
+                Dim url As String = geturl(fl)
                 ' The URL is kept in ToolTipText, which mi_click navigates to. Folder items carry
                 ' no URL and get no Click handler.
                 mi.ToolTipText = url
                 mi.Name = mi.Text
-                Dim ico As String = geticon(fl.ToString)
+                Dim ico As String = geticon(fl)
                 If ico = "" Then
                     Dim thisExe As System.Reflection.Assembly
                     Dim file As String
@@ -299,10 +298,9 @@ Partial Public Class Form1
             If fl.Substring(fl.LastIndexOf(".") + 1) = "url" Then
                 Dim mi As New ToolStripMenuItem
                 mi.Text = fl.Substring(fl.LastIndexOf("\") + 1).Replace(".url", "")
-                mi.Tag = fl.ToString
+                mi.Tag = fl
                 mi1.DropDownItems.Add(mi)
-                Dim getdir As String = geticon(fl.ToString)
-                Dim ico As String = geticon(fl.ToString)
+                Dim ico As String = geticon(fl)
                 If ico = "" Then
                     Dim thisExe As System.Reflection.Assembly
                     Dim file As String
@@ -316,8 +314,7 @@ Partial Public Class Form1
                     mi.Image = Image.FromFile(ico)
 
                 End If
-                Dim str1 As String = geturl(fl.ToString)
-                mi.ToolTipText = str1
+                mi.ToolTipText = geturl(fl)
                 mi.Name = mi.Text
 
                 AddHandler mi.Click, AddressOf mi_click
@@ -329,28 +326,25 @@ Partial Public Class Form1
         Dim mi As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
         brows(mi.ToolTipText)
     End Sub
-    Private Function geturl(ByVal a As String)
-        Dim b As String = ""
-        Dim url As String = New String(Chr(0), 255)
-        Dim Msg As Integer = GetPrivateProfileString("InternetShortcut", "url", "", url, 255, a)
+    Private Function geturl(ByVal a As String) As String
+        Dim url As String = New String(ControlChars.NullChar, 255)
+        GetPrivateProfileString("InternetShortcut", "url", "", url, 255, a)
         ' GetPrivateProfileString writes a null-terminated value into the 255-character buffer of
-        ' Chr(0), so cutting before the first Chr(0) leaves just the value. An 11-character URL
+        ' nulls, so cutting before the first null leaves just the value. An 11-character URL
         ' puts the first null at position 12, and Left keeps 11. A missing key writes the ""
         ' default, so the first null is at position 1 and the result is "".
-        url = Microsoft.VisualBasic.Left(url, InStr(url, Chr(0)) - 1)
-        b = url
-        Return b
+        url = Microsoft.VisualBasic.Left(url, InStr(url, ControlChars.NullChar) - 1)
+        Return url
     End Function
 
-    Private Function geticon(ByVal a As String)
+    Private Function geticon(ByVal a As String) As String
         Dim b As String = ""
         Dim c As String = ""
-        Dim d As String = ""
-        Dim iconfile As String = New String(Chr(0), 255)
-        Dim Msg As Integer = GetPrivateProfileString("InternetShortcut", "IconFile", "", iconfile, 255, a)
-        ' This trims the same way as geturl: the IconFile value ends at the first Chr(0), and a
+        Dim iconfile As String = New String(ControlChars.NullChar, 255)
+        GetPrivateProfileString("InternetShortcut", "IconFile", "", iconfile, 255, a)
+        ' This trims the same way as geturl: the IconFile value ends at the first null, and a
         ' missing key yields "".
-        iconfile = Microsoft.VisualBasic.Left(iconfile, InStr(iconfile, Chr(0)) - 1)
+        iconfile = Microsoft.VisualBasic.Left(iconfile, InStr(iconfile, ControlChars.NullChar) - 1)
         b = iconfile
 
         Dim iconUri As Uri
@@ -359,16 +353,13 @@ Partial Public Class Form1
         If Not b = "" Then iconUri = New Uri(b)
         ' The icon cache lives under the current working directory, not the program folder, so its
         ' location follows wherever the process was started.
-        If Directory.Exists(Environment.CurrentDirectory.ToString & "\icon\") = False Then
-            Directory.CreateDirectory(Environment.CurrentDirectory.ToString & "\icon\")
+        If Directory.Exists(Environment.CurrentDirectory & "\icon\") = False Then
+            Directory.CreateDirectory(Environment.CurrentDirectory & "\icon\")
         End If
         If Not b = "" Then
-            Dim dr As String = a.Substring(a.LastIndexOf("\") + 1).Replace(".url", "")
-            Dim h As String = New String(Chr(0), 255)
-            h = iconUri.Host.ToString
+            Dim h As String = iconUri.Host
             Dim t As String = h & ".ico"
-            Dim fname As String = b.Substring(b.LastIndexOf("/") + 1)
-            c = Environment.CurrentDirectory.ToString & "\icon\" & t
+            c = Environment.CurrentDirectory & "\icon\" & t
 
             ' An existing cache file is returned as is, and nothing is downloaded again.
             If System.IO.File.Exists(c) = False Then
@@ -426,7 +417,6 @@ Partial Public Class Form1
 
     Private Sub orderfav()
 
-        Dim favobj As New SHDocVw.ShellUIHelper()
         Dim selectDirectory As New DirectoryInfo(Environment.GetFolderPath(Environment.SpecialFolder.Favorites))
 
         ' Passing the form handle makes this window the dialog's owner; the path is the user's
