@@ -112,12 +112,12 @@ Partial Public Class Form1
     Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
     ''' <summary>
-    ''' Private Integer, starting at 0 until code in this class assigns it.
+    ''' 1 while webbrowser1_unload disposes the browser of the only tab, so that
+    ''' WebBrowser1_Disposed puts a new one in its place.
     ''' </summary>
     Private wbcl As Integer
     ''' <summary>
-    ''' Starts at Date's minimum value, not Nothing, until it is assigned, so comparisons against it
-    ''' before the first assignment see that minimum.
+    ''' The time a middle-click last opened a link; Date's minimum value until then.
     ''' </summary>
     Private t As Date
 
